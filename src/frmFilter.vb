@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.Linq
 
 ''' <summary>
-''' Sorts the first grid on frmSelectionPanel.tabImport by the checked columns. The grid's column
+''' Sorts the first grid on frmSelectionPanel.tcTables by the checked columns. The grid's column
 ''' order must match the columns of My.Settings.DataTable_value.
 ''' </summary>
 Public Class frmFilter
@@ -62,7 +62,7 @@ Public Class frmFilter
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
         ' Expects the grid to be the first control on the first tab; any other control there makes
         ' the casts throw.
-        Dim tbctrl As TabControl = frmSelectionPanel.tabImport
+        Dim tbctrl As TabControl = frmSelectionPanel.tcTables
         ' Descending uses the top list and ascending the bottom one. If neither box is checked,
         ' Apply does nothing.
         If cb2.Checked Then
@@ -89,7 +89,7 @@ Public Class frmFilter
 
 #Region "Clear Sort filter codes"
     Private Sub btnClearFilters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearFilters.Click
-        Dim tbctrl As TabControl = frmSelectionPanel.tabImport
+        Dim tbctrl As TabControl = frmSelectionPanel.tcTables
         ' With no sorted column this is Nothing, so Sort throws and the empty Catch leaves the
         ' grid as it is.
         Dim sortCol As DataGridViewColumn = CType(tbctrl.TabPages.Item(0).Controls.Item(0), DataGridView).SortedColumn

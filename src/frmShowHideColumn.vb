@@ -9,7 +9,7 @@ Public Class frmShowHideColumn
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
-        Dim tabImport As TabControl = frmSelectionPanel.tabImport
+        Dim tabImport As TabControl = frmSelectionPanel.tcTables
         For i As Integer = 0 To clb1.items.count - 1
             If clb1.getitemcheckstate(i) = CheckState.Checked Then
                 CType(tabImport.SelectedTab.Controls(0), DataGridView).Columns(i).Visible = True
@@ -39,7 +39,7 @@ Public Class frmShowHideColumn
     Private Sub frmShowHideColumn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.BackColor = My.Settings.Frm_Color
-        Dim tabImport As TabControl = frmSelectionPanel.tabImport
+        Dim tabImport As TabControl = frmSelectionPanel.tcTables
 
         Me.BackColor = My.Settings.Frm_Color
 

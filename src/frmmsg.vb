@@ -10,6 +10,10 @@ Public Class frmMsg
         txtlg.Visible = False
         Me.Text = "Update Version"
         ShowIcon = False
+        Language_es.main(txtlg)
+        If txtlg.Text.Trim() = "es" Then
+            Language_es.frmMsg_es(Me, Label1, Label2)
+        End If
     End Sub
 
 End Class

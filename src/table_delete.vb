@@ -82,7 +82,7 @@ Public Class table_delete
     End Sub
 
     Private Sub load_login_settings()
-        Dim temp_text As String = Decrypt(My.Settings.Login_Main_Cnn, "wcmx7432")
+        Dim temp_text As String = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
         txtcnn.Text = temp_text
         txthidetable.Text = My.Settings.Login_Table_Cnn
         txthidedatabase.Text = My.Settings.NoLogin_Database

@@ -1,0 +1,3 @@
+Public Class frmActivationInfo
+
+End Class
