@@ -13,16 +13,24 @@ osuser=$(id -un)
   for schema in "$user" "$osuser"; do
     echo "GRANT ALL PRIVILEGES ON *.* TO '$schema'@'localhost';"
     echo "CREATE DATABASE IF NOT EXISTS \`$schema\`;"
-    echo "CREATE OR REPLACE VIEW \`$schema\`.USER_TABLES AS
-            SELECT TABLE_NAME FROM information_schema.TABLES
-            WHERE TABLE_SCHEMA = '$schema' AND TABLE_TYPE = 'BASE TABLE';"
-    echo "CREATE OR REPLACE VIEW \`$schema\`.USER_TAB_COLUMNS AS
-            SELECT TABLE_NAME, COLUMN_NAME, UPPER(DATA_TYPE) AS DATA_TYPE,
-                   COALESCE(CHARACTER_MAXIMUM_LENGTH, NUMERIC_PRECISION, 0) AS DATA_LENGTH,
-                   CASE IS_NULLABLE WHEN 'YES' THEN 'Y' ELSE 'N' END AS NULLABLE
-            FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = '$schema';"
-    echo "CREATE OR REPLACE VIEW \`$schema\`.USER_TABLESPACES AS
-            SELECT SCHEMA_NAME AS TABLESPACE_NAME FROM information_schema.SCHEMATA
-            WHERE SCHEMA_NAME NOT IN ('information_schema', 'mysql', 'performance_schema', 'sys');"
+    # Oracle's unquoted names know no case, MariaDB's table names here do: each view is made under
+    # both spellings.
+    for view in USER_TABLES user_tables; do
+      echo "CREATE OR REPLACE VIEW \`$schema\`.$view AS
+              SELECT TABLE_NAME FROM information_schema.TABLES
+              WHERE TABLE_SCHEMA = '$schema' AND TABLE_TYPE = 'BASE TABLE';"
+    done
+    for view in USER_TAB_COLUMNS user_tab_columns; do
+      echo "CREATE OR REPLACE VIEW \`$schema\`.$view AS
+              SELECT TABLE_NAME, COLUMN_NAME, UPPER(DATA_TYPE) AS DATA_TYPE,
+                     COALESCE(CHARACTER_MAXIMUM_LENGTH, NUMERIC_PRECISION, 0) AS DATA_LENGTH,
+                     CASE IS_NULLABLE WHEN 'YES' THEN 'Y' ELSE 'N' END AS NULLABLE
+              FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = '$schema';"
+    done
+    for view in USER_TABLESPACES user_tablespaces; do
+      echo "CREATE OR REPLACE VIEW \`$schema\`.$view AS
+              SELECT SCHEMA_NAME AS TABLESPACE_NAME FROM information_schema.SCHEMATA
+              WHERE SCHEMA_NAME NOT IN ('information_schema', 'mysql', 'performance_schema', 'sys');"
+    done
   done
 } | mariadb

@@ -641,7 +641,8 @@ Namespace My
         End Property
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SettingsSerializeAsAttribute(Global.System.Configuration.SettingsSerializeAs.Binary)>  _
         Public Property Proxy_FTP() As Global.System.Net.WebProxy
             Get
                 Return CType(Me("Proxy_FTP"),Global.System.Net.WebProxy)
