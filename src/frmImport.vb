@@ -40,12 +40,26 @@ Public Class frmImport
         SendMessage(ProgressBar_Name.Handle, &H410, ProgressBar_Color, 0)
     End Sub
 
+    Private DES As New System.Security.Cryptography.TripleDESCryptoServiceProvider
+    Private MD5 As New System.Security.Cryptography.MD5CryptoServiceProvider
+
+    Public Function MD5Hash(ByVal value As String) As Byte()
+        Return MD5.ComputeHash(System.Text.ASCIIEncoding.ASCII.GetBytes(value))
+    End Function
+
+    Public Function Decrypt(ByVal EncryptedString As String, ByVal Keys As String) As String
+        DES.Key = MD5Hash(Keys)
+        DES.Mode = System.Security.Cryptography.CipherMode.ECB
+        Dim Buffer As Byte() = Convert.FromBase64String(EncryptedString)
+        Return System.Text.ASCIIEncoding.ASCII.GetString(DES.CreateDecryptor().TransformFinalBlock(Buffer, 0, Buffer.Length))
+    End Function
+
     ''' <summary>
     ''' txthidecnn holds the Oracle connection string used by every database call in this form. Load
     ''' hides these boxes.
     ''' </summary>
     Private Sub load_login_settings()
-        txthidecnn.Text = My.Settings.Login_Main_Cnn
+        txthidecnn.Text = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
         txthidedb.Text = My.Settings.NoLogin_Database
         txtTableFileName.Text = My.Settings.Login_Table_Cnn
         txthidesv.Text = My.Settings.NoLogin_Server
@@ -722,7 +736,8 @@ Public Class frmImport
                         mtxt1.Text &= ")"
                     End If
                 Else
-                    mtxt1.Text = txt1.Remove(lastComma)
+                    ' Only a comma after the last parenthesis trails; the one before CONSTRAINT stays.
+                    If lastComma > lastParen Then mtxt1.Text = txt1.Remove(lastComma)
                     mtxt1.Text &= ")"
                 End If
 

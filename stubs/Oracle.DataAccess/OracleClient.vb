@@ -1,6 +1,6 @@
 ' Stand-in for Oracle's client library and an Oracle server: the members of Oracle.DataAccess.Client
 ' that NORVEDEX calls, handing every statement on to MariaDB (through MySqlConnector), each session in
-' sql_mode=ORACLE. Oracle's dictionary views are made by setup.sh beside this folder.
+' sql_mode=ORACLE (strict, as Oracle refuses a value that does not fit). Oracle's dictionary views are made by setup.sh beside this folder.
 Namespace Oracle.DataAccess.Client
 
     Public Class OracleConnection
@@ -12,7 +12,7 @@ Namespace Oracle.DataAccess.Client
             ' Every session, opened here or by an adapter, speaks MariaDB's Oracle dialect.
             AddHandler Inner.StateChange, Sub(s, e)
                                               If e.CurrentState = ConnectionState.Open Then
-                                                  Using setMode As New MySqlCommand("SET SESSION sql_mode = 'ORACLE'", Inner)
+                                                  Using setMode As New MySqlCommand("SET SESSION sql_mode = 'ORACLE,STRICT_ALL_TABLES'", Inner)
                                                       setMode.ExecuteNonQuery()
                                                   End Using
                                               End If

@@ -128,3 +128,28 @@ Friend Module Links
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 End Module
+
+Friend Module Files
+    ''' <summary>An answer to an open-file dialog: types the path and presses Open.</summary>
+    Public Function Choose(path As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim all As New List(Of Control)
+                   Dim walk As Action(Of Control) = Sub(c)
+                                                        all.Add(c)
+                                                        For Each child As Control In c.Controls
+                                                            walk(child)
+                                                        Next
+                                                    End Sub
+                   walk(f)
+                   all.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Writes a file for an import and returns its path.</summary>
+    Public Function Made(name As String, ParamArray lines() As String) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        IO.File.WriteAllText(path, String.Join(Environment.NewLine, lines) & Environment.NewLine)
+        Return path
+    End Function
+End Module
