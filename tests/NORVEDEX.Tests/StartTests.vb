@@ -18,6 +18,25 @@ Public Class StartTests
         Finish()
     End Sub
 
+    <Fact>
+    Public Sub Start_ends_when_the_trial_form_is_closed_with_the_trial_over()
+        Dim shown As New List(Of String)
+        Settings.Day_Validation = 1
+        Settings.Month_Validation = 1
+        Settings.Year_Validation = 2000
+        Dim main As frmSelectionPanel = NORVEDEX.My.MyProject.Forms.frmSelectionPanel
+        Using New Answers(Sub(f)
+                              shown.Add(f.Name)
+                              f.Close()
+                          End Sub)
+            main.Show()
+        End Using
+        Application.DoEvents()
+        Assert.Equal({"frmvalidate"}, shown)
+        Assert.True(main.IsDisposed)
+        NORVEDEX.My.MyProject.Forms.frmSelectionPanel = Nothing
+    End Sub
+
     Private Function Trial(startedOn As Date) As frmvalidate
         Settings.Day_Validation = startedOn.Day
         Settings.Month_Validation = startedOn.Month
