@@ -120,6 +120,7 @@ Public Class StartTests
         Assert.True(Settings.Proxy_Bool_FTP)
         Assert.Equal("proxy.localhost", Settings.Proxy_FTP.Address.Host)
         Assert.Equal("3128", Settings.ServerPort_Proxy)
+        Assert.Equal(Drawing.Color.Black, Settings.FontColor_User)
     End Sub
 
     Private Function Decrypted() As String
