@@ -64,6 +64,7 @@ Public Class frmlogin
             cboDatabase.SelectedIndex = Math.Max(0, cboDatabase.FindStringExact(chosen))
             Return True
         Catch ex As Exception
+            cboDatabase.Text = chosen
             MsgBox("Cannot sign in" & vbNewLine & "Cause : " & ex.Message, MsgBoxStyle.Exclamation, "Connection")
             Return False
         End Try

@@ -96,7 +96,7 @@ Public Class StartTests
         Dim form As frmvalidate = Trial(Date.Today)
         Dim opened As New List(Of String)
         Dim note As Action(Of Form) = Sub(f)
-                                          opened.Add(f.Name)
+                                          opened.Add(f.GetType().Name)
                                           f.Close()
                                       End Sub
         Using New Answers(note, note, note)
