@@ -255,10 +255,11 @@ Public Class frmvalidate
             pb1.Value = 30
             pb1.Maximum = 30
             pb1.Minimum = 0
-            ' Once the month has changed, only the current day is compared. With the example
-            ' above, the trial ends on day 19 and on day 5 it shows 19 - 5 = 14.
-            If DateTime.Now.Month <> My.Settings.Month_Validation Then
-                If actualDay >= remainingdays_disabled Then 'Mes Actual > ayer
+            ' In the month after the start month, only the current day is compared. With the example
+            ' above, the trial ends on day 19 and on day 5 it shows 19 - 5 = 14. Any later month, or
+            ' the start month of a later year, is over once 30 days have passed since the start.
+            If DateTime.Now.Month <> My.Settings.Month_Validation Or DateTime.Now.Year <> My.Settings.Year_Validation Then
+                If actualDay >= remainingdays_disabled Or DateDiff(DateInterval.Day, DateSerial(My.Settings.Year_Validation, My.Settings.Month_Validation, My.Settings.Day_Validation), DateTime.Today) >= 30 Then 'Mes Actual > ayer
                     RemainingDays = 0
 
                     If RemainingDays = 0 Then

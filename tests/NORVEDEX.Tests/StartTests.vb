@@ -62,15 +62,22 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Trial_started_in_an_earlier_31_day_month_is_over()
+    Public Sub Trial_started_in_an_earlier_31_day_month_or_months_or_a_year_ago_is_over()
         Dim started As New Date(Date.Today.Year, Date.Today.Month, 1)
         Do
             started = started.AddMonths(-1)
         Loop Until Date.DaysInMonth(started.Year, started.Month) = 31
-        Dim form As frmvalidate = Trial(started)
-        Assert.Equal("Please provide a product key.", form.lblRemainingDays.Text)
-        Assert.False(form.btnTrial.Enabled)
-        form.Dispose()
+        Dim lastYear As Integer = Date.Today.Year - 1
+        Dim month As Integer = Date.Today.Month
+        ' The last day of the month three months back; the current month a year back, a day before and after today's.
+        Dim threeMonthsBack As Date = New Date(Date.Today.Year, month, 1).AddMonths(-2).AddDays(-1)
+        For Each startedOn As Date In {started, threeMonthsBack, New Date(lastYear, month, Math.Max(1, Date.Today.Day - 1)),
+                                       New Date(lastYear, month, Math.Min(Date.DaysInMonth(lastYear, month), Date.Today.Day + 1))}
+            Dim form As frmvalidate = Trial(startedOn)
+            Assert.Equal("Please provide a product key.", form.lblRemainingDays.Text)
+            Assert.False(form.btnTrial.Enabled)
+            form.Dispose()
+        Next
     End Sub
 
     <Fact>
