@@ -41,6 +41,23 @@ Public Class TableTests
         Assert.Equal(3, main.bn1.BindingSource.Count)
     End Sub
 
+    ''' <summary>Whether the tab control, owner-drawn, draws anything in the header of its first tab.</summary>
+    Private Function DrawsFirstHeader(tabs As TabControl) As Boolean
+        Using picture As New Drawing.Bitmap(120, 24), canvas As Drawing.Graphics = Drawing.Graphics.FromImage(picture)
+            canvas.Clear(Drawing.Color.White)
+            Dim draw As Reflection.MethodInfo = GetType(TabControl).GetMethod("OnDrawItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            draw.Invoke(tabs, {New DrawItemEventArgs(canvas, tabs.Font, New Drawing.Rectangle(0, 0, 120, 24), 0, DrawItemState.None)})
+            Return Enumerable.Range(0, 120 * 24).Any(Function(i) picture.GetPixel(i Mod 120, i \ 120).R < 128)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Ribbon_and_opened_table_tabs_show_their_names()
+        Open(main, "NOTES")
+        Assert.True(DrawsFirstHeader(main.tbcMenu))
+        Assert.True(DrawsFirstHeader(main.tcTables))
+    End Sub
+
     <Fact>
     Public Sub Revert_brings_back_the_old_values_and_reload_the_saved_ones()
         Dim grid As DataGridView = Open(main, "CUSTOMERS")
