@@ -106,6 +106,7 @@ Public Class db_new
                 Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            If con IsNot Nothing Then con.Close()
             MsgBox("Error adding tablespace" & vbNewLine & "Cause :" & ex.Message, MsgBoxStyle.Exclamation, "Create tablespace info")
             txtdatabase.Clear()
             Cursor = Cursors.Default
@@ -145,7 +146,8 @@ Public Class db_new
             Next
 
         Catch ex As Exception
-
+            If con IsNot Nothing Then con.Close()
+            MsgBox("Error listing tablespaces" & vbNewLine & "Cause :" & ex.Message, MsgBoxStyle.Exclamation, "Create tablespace info")
         End Try
     End Sub
 

@@ -93,12 +93,12 @@ Public Class frmFilter
         ' With no sorted column this is Nothing, so Sort throws and the empty Catch leaves the
         ' grid as it is.
         Dim sortCol As DataGridViewColumn = CType(tbctrl.TabPages.Item(0).Controls.Item(0), DataGridView).SortedColumn
-        Dim sortDir As System.ComponentModel.ListSortDirection
+        Dim sortDir As System.ComponentModel.ListSortDirection = If(CType(tbctrl.TabPages.Item(0).Controls.Item(0), DataGridView).SortOrder = SortOrder.Descending, System.ComponentModel.ListSortDirection.Descending, System.ComponentModel.ListSortDirection.Ascending)
 
         Try
 
-            ' sortDir is never set before this point, so it holds Ascending and the grid is
-            ' re-sorted ascending before the glyph is cleared.
+            ' sortDir is the grid's current direction, so the grid keeps its order while the glyph
+            ' is cleared.
             CType(tbctrl.TabPages.Item(0).Controls.Item(0), DataGridView).Sort(sortCol, sortDir)
 
             If sortDir = System.ComponentModel.ListSortDirection.Ascending Then
@@ -158,16 +158,16 @@ Public Class frmFilter
 
 #Region "Check if checkBoxList checked"
     ''' <summary>
-    ''' Any change of selection unchecks every item in the list.
+    ''' Any change of selection unchecks every other item in the list.
     ''' </summary>
     Private Sub clb1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clb1.SelectedIndexChanged
         For i As Integer = 0 To clb1.Items.Count - 1
-            clb1.SetItemChecked(i, False)
+            If i <> clb1.SelectedIndex Then clb1.SetItemChecked(i, False)
         Next
     End Sub
     Private Sub clb2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clb2.SelectedIndexChanged
         For j As Integer = 0 To clb2.Items.Count - 1
-            clb2.SetItemChecked(j, False)
+            If j <> clb2.SelectedIndex Then clb2.SetItemChecked(j, False)
         Next
     End Sub
 #End Region

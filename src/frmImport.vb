@@ -99,8 +99,8 @@ Public Class frmImport
             gbTable.Visible = False
 
             ' Only the first checked box in this order is used, and the CheckedChanged handlers
-            ' keep at most one checked. Tab goes through the space import, which splits on a
-            ' single space.
+            ' keep at most one checked. Tab goes through the space import, which then splits on a
+            ' tab.
             If cbDelComma.Checked Then
                 import_csv_coma_headers()
             ElseIf cbDelPoint.Checked Then
@@ -213,6 +213,7 @@ Public Class frmImport
             bs.DataSource = dt1
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully imported", vbInformation, "Data import")
             Me.Cursor = Cursors.Default
@@ -240,7 +241,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, " ", Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, If(cbDelTab.Checked, vbTab, " "), Convert.ToInt32(NumericUpDown1.Value.ToString()))
             Me.dgv1Import.DataSource = dt1
 
             For Each objrowdgv As DataGridViewRow In dgv1Import.Rows
@@ -253,6 +254,7 @@ Public Class frmImport
             bs.DataSource = dt1
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully imported", vbInformation, "Data import")
             Me.Cursor = Cursors.Default
@@ -292,6 +294,7 @@ Public Class frmImport
             bs.DataSource = dt1
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully imported", vbInformation, "Data import")
             Me.Cursor = Cursors.Default
@@ -331,6 +334,7 @@ Public Class frmImport
             bs.DataSource = dt1
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully imported", vbInformation, "Data import")
             Me.Cursor = Cursors.Default
@@ -371,6 +375,7 @@ Public Class frmImport
             bs.DataSource = dt1
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully imported", vbInformation, "Data import")
             Me.Cursor = Cursors.Default
@@ -398,7 +403,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, " ", Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, If(cbDelTab.Checked, vbTab, " "), Convert.ToInt32(NumericUpDown1.Value.ToString()))
             Me.dgv1Import.DataSource = dt1
 
 
@@ -412,6 +417,7 @@ Public Class frmImport
             bs.DataSource = dt1
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully imported", vbInformation, "Data import")
             Me.Cursor = Cursors.Default
@@ -452,6 +458,7 @@ Public Class frmImport
             bs.DataSource = dt1
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully imported", vbInformation, "Data import")
             Me.Cursor = Cursors.Default
@@ -508,7 +515,7 @@ Public Class frmImport
         Next
 
         If header Then
-            For i As Integer = StartRow To lines.Count - 2
+            For i As Integer = StartRow To lines.Count - If(lines.Last() = "", 2, 1)
                 Dim dr As DataRow = tbl.NewRow()
                 col = 0
                 Dim RowItems As String() = {} 'To hold each record
@@ -523,7 +530,7 @@ Public Class frmImport
                 tbl.Rows.Add(dr)
             Next
         Else
-            For i As Integer = StartRow To lines.Count - 2
+            For i As Integer = StartRow To lines.Count - If(lines.Last() = "", 2, 1)
                 Dim dr As DataRow = tbl.NewRow()
                 col = 0
                 Dim RowItems As String() = {} 'To hold each record
@@ -919,6 +926,7 @@ Public Class frmImport
             bs.DataSource = dataSet.Tables(0)
             bn1.BindingSource = bs
             Me.dgv1Import.DataSource = bs
+            setrownumber(dgv1Import)
             txtTableFileName.Text = dialog.FileName
             MsgBox("Data preview has been successfully loaded", vbInformation, "Data import")
             Me.Cursor = Cursors.Default

@@ -33,6 +33,8 @@ Public Class frmPrimaryKey
         Try
             If rb2.Checked AndAlso txtColName.Text = "" Then Exit Sub
             If rb1.Checked AndAlso cboColumn.Text = "" Then Exit Sub
+            Dim column As String = If(rb1.Checked, cboColumn.Text, txtColName.Text)
+            If Not System.Text.RegularExpressions.Regex.IsMatch(column, "^[A-Za-z][A-Za-z0-9_$#]*$") Then Throw New ArgumentException("Invalid column name '" & column & "'")
             If rb1.Checked = True Then
                 st = "ALTER TABLE " & frmSelectionPanel.txttableshow.Text & " ADD CONSTRAINT " & frmSelectionPanel.txttableshow.Text & "_pk PRIMARY KEY (" & cboColumn.Text & ");"
             ElseIf rb2.Checked = True Then
@@ -42,16 +44,17 @@ Public Class frmPrimaryKey
             End If
             Dim connS As String
             connS = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
-            Dim connect = New OracleConnection(connS)
-            Dim command As OracleCommand = connect.CreateCommand
-            connect.Open()
-            For Each part As String In st.Split(";"c)
-                If part.Trim <> "" Then
-                    command.CommandText = part
-                    command.ExecuteNonQuery()
-                End If
-            Next
-            connect.Close()
+            Using connect As New OracleConnection(connS)
+                Dim command As OracleCommand = connect.CreateCommand
+                connect.Open()
+                For Each part As String In st.Split(";"c)
+                    If part.Trim <> "" Then
+                        command.CommandText = part
+                        command.ExecuteNonQuery()
+                    End If
+                Next
+                connect.Close()
+            End Using
 
             Dim resultado As DialogResult
             resultado = MessageBox.Show("Column as primary key was added" & ControlChars.NewLine & ControlChars.NewLine & "Do you want to proceed to reload the table?", "Reload Table", MessageBoxButtons.YesNo, MessageBoxIcon.Question)

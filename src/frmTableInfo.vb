@@ -67,6 +67,9 @@ Public Class frmTableInfo
             dgv1.DataSource = dt
             setrownumber(dgv1)
         Catch ex As Exception
+            MsgBox("Error reading columns" & vbNewLine & "Cause : " & ex.Message, MsgBoxStyle.Exclamation, "Table info")
+        Finally
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 

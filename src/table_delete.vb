@@ -70,7 +70,8 @@ Public Class table_delete
                 i += 1
             Next
         Catch ex As Exception
-
+            If con IsNot Nothing Then con.Close()
+            MsgBox("Error listing tables" + vbCrLf + "Cause : " + ex.Message, MsgBoxStyle.Information, "Delete table info")
         End Try
       
     End Sub
@@ -141,7 +142,7 @@ Public Class table_delete
             End If
 
         Catch ex As Exception
-
+            If con IsNot Nothing Then con.Close()
             MsgBox("Error deleting table" + vbCrLf + "Cause : " + ex.Message, MsgBoxStyle.Information, "Delete table info")
         End Try
         

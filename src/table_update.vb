@@ -60,7 +60,6 @@ Public Class table_update
         cboDataType.Items.Add("LONG RAW")
         cboDataType.Items.Add("BFILE")
         cboDataType.Items.Add("TIMESTAMP")
-        cboDataType.Items.Add("UROWID")
         txtcolumn.Enabled = False
         cboDataType.Enabled = False
         cbNotNull.Enabled = False
@@ -123,6 +122,8 @@ Public Class table_update
                 intI = intI + 1
             Next
         Catch ex As Exception
+            If con IsNot Nothing Then con.Close()
+            MsgBox("Error reading columns" & vbNewLine & "Cause : " & ex.Message, MsgBoxStyle.Exclamation, "Update info")
         End Try
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
@@ -142,6 +143,7 @@ Public Class table_update
             MsgBox("Column '" & txtcolumn.Text & "' was updated", MsgBoxStyle.Information, "New table info")
             btnDiscard.PerformClick()
         Catch ex As Exception
+            If con IsNot Nothing Then con.Close()
             MsgBox("Error updating table" & vbNewLine & "Cause : " & ex.Message, MsgBoxStyle.Exclamation, "Execute info")
         End Try
     End Sub
@@ -211,8 +213,9 @@ Public Class table_update
             btnAdd1.Enabled = False
             If rbAdd.Checked = True Then
                 If cbPK.Checked = True And cbNotNull.Checked = True Then
-                    Dim sqlpk = txtpreview.Text
+                    Dim sqlpk = txtcolumn.Text
                     txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
+                    txtresult.Text += vbNewLine & "ADD COLUMN " + txtpreview.Text + ","
                     txtresult.Text += vbNewLine & "ADD CONSTRAINT " + txthidetable.Text + "_" + sqlpk.ToString + "_pk PRIMARY KEY (" + sqlpk.ToString + ")"
                     txtpreview.Clear()
                 Else
@@ -238,7 +241,7 @@ Public Class table_update
                 End If
             ElseIf rbUpdate.Checked = True Then
                 If cbPK.Checked = True Then
-                    Dim sql3 = txtpreview.Text
+                    Dim sql3 = txtcolumn.Text
                     txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
                     txtresult.Text += vbNewLine & "ADD CONSTRAINT " + txthidetable.Text + "_" + sql3.ToString + "_pk PRIMARY KEY (" + sql3.ToString + ")"
                     txtpreview.Clear()

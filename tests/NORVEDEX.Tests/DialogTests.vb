@@ -7,7 +7,7 @@ Public Class DialogTests
     Private ReadOnly main As frmSelectionPanel
 
     Public Sub New()
-        Drop("CUSTOMERS", "IMPORTED", "PIPED", "FROMXML")
+        Drop("CUSTOMERS", "IMPORTED", "PIPED", "FROMXML", "TABBED", "TABBEDTXT", "NOKEY", "NOKEY2")
         Exec("DROP DATABASE IF EXISTS TS_PERM", "DROP DATABASE IF EXISTS TS_TEMP",
              "CREATE TABLE CUSTOMERS (ID NUMBER(10) PRIMARY KEY, NAME VARCHAR2(40), CITY VARCHAR2(40))",
              "INSERT INTO CUSTOMERS VALUES (1, 'Ana', 'Lima')")
@@ -73,9 +73,11 @@ Public Class DialogTests
     End Sub
 
     ''' <summary>One alteration through table_update's preview: returns the SQL it executed.</summary>
-    Private Function Alter(form As table_update, choice As RadioButton, column As String, type As String, length As String) As String
+    Private Function Alter(form As table_update, choice As RadioButton, column As String, type As String, length As String, Optional key As Boolean = False) As String
         choice.Checked = True
         form.btnSelect.PerformClick()
+        form.cbPK.Checked = key
+        form.cbNotNull.Checked = key
         form.txtcolumn.Text = column
         form.cboDataType.Text = type
         form.txtlength.Text = length
@@ -110,6 +112,30 @@ Public Class DialogTests
         Assert.Equal(80L, Convert.ToInt64(Scalar("SELECT DATA_LENGTH FROM USER_TAB_COLUMNS WHERE TABLE_NAME = 'CUSTOMERS' AND COLUMN_NAME = 'CITY'")))
     End Sub
 
+    <Fact>
+    Public Sub Primary_key_is_set_on_an_updated_column_or_on_an_added_one()
+        Exec("CREATE TABLE NOKEY (CODE VARCHAR2(10))", "CREATE TABLE NOKEY2 (CODE VARCHAR2(10))")
+        Dim executed As New List(Of String)
+        For Each table As String In {"NOKEY", "NOKEY2"}
+            main.tbcMenu.SelectedTab = main.TabManagement
+            Open(main, table)
+            Using New Answers(Sub(f)
+                                  Dim form As table_update = CType(f, table_update)
+                                  If table = "NOKEY" Then
+                                      executed.Add(Alter(form, form.rbUpdate, "CODE", "VARCHAR2", "10", key:=True))
+                                  Else
+                                      executed.Add(Alter(form, form.rbAdd, "ID", "NUMBER", "10", key:=True))
+                                  End If
+                                  form.Close()
+                              End Sub, Answers.OK)
+                main.btnUpdateTable.PerformClick()
+            End Using
+        Next
+        Assert.Equal({"ALTER TABLE NOKEY" & vbNewLine & "ADD CONSTRAINT NOKEY_CODE_pk PRIMARY KEY (CODE)",
+                      "ALTER TABLE NOKEY2" & vbNewLine & "ADD COLUMN ID NUMBER (10) NOT NULL," & vbNewLine & "ADD CONSTRAINT NOKEY2_ID_pk PRIMARY KEY (ID)"}, executed)
+        Assert.Equal("CODE ID", String.Join(" ", New SQL().sql_dt(Cnn, "SELECT COLUMN_NAME FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = 'norvedex' AND COLUMN_KEY = 'PRI' AND TABLE_NAME LIKE 'NOKEY%' ORDER BY TABLE_NAME").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+    End Sub
+
     ''' <summary>
     ''' Imports a file into the named table from the main window: preview through the button given, then
     ''' create; returns the messages shown.
@@ -124,7 +150,9 @@ Public Class DialogTests
                                         End Sub
         Dim replies As New Answers({CType(Sub(f)
                                        With CType(f, frmImport)
-                                           If delimiter IsNot Nothing Then
+                                           If delimiter = vbTab Then
+                                               .cbDelTab.Checked = True
+                                           ElseIf delimiter IsNot Nothing Then
                                                .cbDelOther.Checked = True
                                                .txtCBOther.Text = delimiter
                                            End If
@@ -157,6 +185,13 @@ Public Class DialogTests
         Assert.Equal("Oslo", Scalar("SELECT CITY FROM PIPED WHERE CODE = '8'"))
         Import(Made("rows.xml", "<rows>", "<row><CODE>5</CODE><NAME>Eve</NAME></row>", "<row><CODE>6</CODE><NAME>Fay</NAME></row>", "</rows>"), "FROMXML")
         Assert.Equal(2L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM FROMXML")))
+        ' Tab-separated, the CSV file without a line break after its last record.
+        Dim tabbed As String = Made("tabbed.csv", "CODE" & vbTab & "NAME", "1" & vbTab & "Ana", "2" & vbTab & "Bo")
+        IO.File.WriteAllText(tabbed, IO.File.ReadAllText(tabbed).TrimEnd())
+        Import(tabbed, "TABBED", vbTab)
+        Assert.Equal("Bo", Scalar("SELECT NAME FROM TABBED WHERE CODE = '2'"))
+        Import(Made("tabbed.txt", "CODE" & vbTab & "CITY", "7" & vbTab & "Lima"), "TABBEDTXT", vbTab)
+        Assert.Equal("Lima", Scalar("SELECT CITY FROM TABBEDTXT WHERE CODE = '7'"))
     End Sub
 
     <Fact>

@@ -31,7 +31,8 @@ Public Class HelperTests
         Dim grid As New DataGridView()
         Dim navigator As New BindingNavigator()
         helpers.sql_dgv(Cnn, "SELECT * FROM HELPED", grid, navigator)
-        Assert.Equal("one,two", Names(CType(grid.DataSource, DataTable)))
+        Assert.Same(navigator.BindingSource, grid.DataSource)
+        Assert.Equal("one,two", Names(CType(navigator.BindingSource.DataSource, DataTable)))
         Assert.Equal(2, navigator.BindingSource.Count)
 
         helpers.sql_scalar(Cnn, "SELECT ID, NAME FROM HELPED ORDER BY ID", grid, navigator)
@@ -44,9 +45,11 @@ Public Class HelperTests
         Dim chart As Chart = helpers.sql_chart(Cnn, "SELECT * FROM HELPED", New Chart())
         Assert.Equal(2, CType(chart.DataSource, DataTable).Rows.Count)
 
-        Dim server As DataTable = helpers.sql_server_settings(Cnn, ServerQuery, "", "", "", "")
+        Dim name As String = "", version As String = "", user As String = "", edition As String = ""
+        Dim server As DataTable = helpers.sql_server_settings(Cnn, ServerQuery, name, version, user, edition)
         Assert.Equal("localhost", server.Rows(0)("ServerName"))
-        Assert.StartsWith("norvedex@", CStr(server.Rows(0)("LoggedUser")))
+        Assert.Equal({"localhost", "MariaDB"}, {name, edition})
+        Assert.StartsWith("norvedex@", user)
 
         Assert.Equal("one,two", Names(helpers.sql_update(Cnn, "SELECT * FROM HELPED ORDER BY ID", "HELPED").Tables("HELPED")))
     End Sub
@@ -72,17 +75,35 @@ Public Class HelperTests
         Dim grid As New DataGridView()
         Dim navigator As New BindingNavigator()
         SQLCNN.sql_dgv(Cnn, "SELECT * FROM HELPED", grid, navigator)
-        Assert.Equal(2, CType(grid.DataSource, DataTable).Rows.Count)
+        Assert.Same(navigator.BindingSource, grid.DataSource)
+        Assert.Equal(2, navigator.BindingSource.Count)
         SQLCNN.sql_scalar(Cnn, "SELECT ID FROM HELPED", grid, navigator)
         Assert.Same(navigator.BindingSource, grid.DataSource)
         Assert.Equal(3, SQLCNN.sql_datareader_tree(Cnn, "SELECT NAME FROM HELPED UNION SELECT 'three' FROM DUAL", Tree()).Nodes(0).Nodes(0).Nodes.Count)
         Assert.Equal(2, CType(SQLCNN.sql_chart(Cnn, "SELECT * FROM HELPED", New Chart()).DataSource, DataTable).Rows.Count)
-        Assert.Equal("MariaDB", SQLCNN.sql_server_settings(Cnn, ServerQuery, "", "", "", "").Rows(0)("Edition"))
+        Dim edition As String = ""
+        Assert.Equal("MariaDB", SQLCNN.sql_server_settings(Cnn, ServerQuery, "", "", "", edition).Rows(0)("Edition"))
+        Assert.Equal("MariaDB", edition)
         Assert.Equal(2, SQLCNN.sql_update(Cnn, "SELECT * FROM HELPED", "HELPED").Tables("HELPED").Rows.Count)
         Dim combo As New ComboBox With {.Text = "localhost"}
         Assert.True(SQLCNN.cnn_ini_sql("localhost", "SELECT NAME FROM HELPED", "norvedex", "norvedex", combo))
         Assert.True(SQLCNN.cnn_ini("localhost", "SELECT 1 FROM DUAL", combo))
         Assert.Equal(3, combo.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Helpers_close_their_connections_with_or_without_rows()
+        Dim helpers As New SQL()
+        Dim combo As New ComboBox With {.Text = "localhost"}
+        Dim text As String = ""
+        Closes(Sub() helpers.cnn_ini("localhost", "SELECT 1 FROM DUAL", combo))
+        Closes(Sub() helpers.cnn_ini_sql("localhost", "SELECT NAME FROM HELPED WHERE ID = 0", "norvedex", "norvedex", combo))
+        Closes(Sub() helpers.sql_dt(Cnn, "SELECT * FROM HELPED"))
+        Closes(Sub() helpers.sql_server_settings(Cnn, ServerQuery, text, text, text, text))
+        Closes(Sub() SQLCNN.cnn_ini("localhost", "SELECT 1 FROM DUAL", combo))
+        Closes(Sub() SQLCNN.cnn_ini_sql("localhost", "SELECT NAME FROM HELPED WHERE ID = 0", "norvedex", "norvedex", combo))
+        Closes(Sub() SQLCNN.sql_dt(Cnn, "SELECT * FROM HELPED"))
+        Closes(Sub() SQLCNN.sql_server_settings(Cnn, ServerQuery, text, text, text, text))
     End Sub
 
     <Fact>

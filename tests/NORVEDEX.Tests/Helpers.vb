@@ -36,6 +36,29 @@ Friend Module Db
         Next
     End Sub
 
+    ''' <summary>
+    ''' Runs a call and then waits until MariaDB holds no more sessions of the test user and of the
+    ''' operating-system user than before it: fails if the call leaves a connection open.
+    ''' </summary>
+    Public Sub Closes(work As Action)
+        Using watcher As New OracleConnection(Cnn)
+            watcher.Open()
+            Dim sessions As New OracleCommand("SELECT COUNT(*) FROM information_schema.PROCESSLIST WHERE USER IN ('norvedex', :osuser)", watcher)
+            sessions.Parameters.Add(New OracleParameter("osuser", Environment.UserName))
+            ' Connections that earlier work left to the collector are closed first.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            Threading.Thread.Sleep(100)
+            Dim before As Long = Convert.ToInt64(sessions.ExecuteScalar())
+            work()
+            Dim deadline As Date = Date.Now.AddSeconds(1)
+            Do While Convert.ToInt64(sessions.ExecuteScalar()) > before AndAlso Date.Now < deadline
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.True(Convert.ToInt64(sessions.ExecuteScalar()) <= before, "a connection was left open")
+        End Using
+    End Sub
+
     ''' <summary>The language file that the program reads from its working folder.</summary>
     Public Sub Language(code As String)
         IO.File.WriteAllText(IO.Path.Combine("My settings", "lng.txt"), code & vbNewLine)
@@ -126,6 +149,15 @@ Friend Module Links
     ''' <summary>Clicks a link label as a user does.</summary>
     Public Sub Click(link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ''' <summary>Clicks an item of a checked list box as a user does with the mouse.</summary>
+    Public Sub Click(list As CheckedListBox, index As Integer)
+        Dim spot As Drawing.Rectangle = list.GetItemRectangle(index)
+        Dim press As New MouseEventArgs(MouseButtons.Left, 1, spot.X + 20, spot.Y + spot.Height \ 2, 0)
+        For Each name As String In {"OnMouseDown", "OnMouseUp", "OnClick", "OnMouseClick"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {If(name = "OnClick", EventArgs.Empty, press)})
+        Next
     End Sub
 End Module
 

@@ -37,8 +37,10 @@ Public Class TableTests
         Assert.Equal("3", grid.Rows(2).HeaderCell.Value)
         Assert.Equal("CUSTOMERS", main.txttableshow.Text)
         Assert.Equal("CUSTOMERS", Settings.Login_Table_Cnn)
-        Assert.Same(grid.DataSource, Settings.DataTable_value)
+        Assert.Same(main.bn1.BindingSource.DataSource, Settings.DataTable_value)
         Assert.Equal(3, main.bn1.BindingSource.Count)
+        main.bn1.MoveNextItem.PerformClick()
+        Assert.Equal(1, grid.CurrentRow.Index)
     End Sub
 
     ''' <summary>Whether the tab control, owner-drawn, draws anything in the header of its first tab.</summary>
@@ -139,25 +141,31 @@ Public Class TableTests
     End Sub
 
     <Fact>
-    Public Sub Sort_form_sorts_descending_and_ascending_by_the_checked_column_and_clears()
+    Public Sub Sort_form_sorts_descending_and_ascending_by_the_clicked_column_and_clears()
         Dim grid As DataGridView = Open(main, "CUSTOMERS")
         main.tbcMenu.SelectedTab = main.TabOperation
+        Dim seen As New List(Of Object)
         Using New Answers(Sub(f)
                               With CType(f, frmFilter)
-                                  .clb1.SetItemChecked(1, True)
+                                  Click(.clb1, 1)
                                   .btnApply.PerformClick()
-                                  Assert.Equal("Cy", grid.Rows(0).Cells("NAME").Value)
-                                  .cb1.Checked = True
-                                  .clb2.SetItemChecked(2, True)
-                                  .btnApply.PerformClick()
-                                  Assert.Equal("Lima", grid.Rows(0).Cells("CITY").Value)
+                                  seen.Add(grid.Rows(0).Cells("NAME").Value)
                                   .btnClearFilters.PerformClick()
-                                  Assert.Equal(SortOrder.None, grid.Columns("CITY").HeaderCell.SortGlyphDirection)
+                                  seen.Add(grid.Rows(0).Cells("NAME").Value)
+                                  seen.Add(grid.Columns("NAME").HeaderCell.SortGlyphDirection)
+                                  .cb1.Checked = True
+                                  Click(.clb2, 2)
+                                  .btnApply.PerformClick()
+                                  seen.Add(grid.Rows(0).Cells("CITY").Value)
+                                  .btnClearFilters.PerformClick()
+                                  seen.Add(grid.Columns("CITY").HeaderCell.SortGlyphDirection)
                                   .Close()
                               End With
                           End Sub)
             main.btnSortForm.PerformClick()
         End Using
+        ' Clearing keeps the order and drops the sort glyph.
+        Assert.Equal({"Cy", "Cy", SortOrder.None, "Lima", SortOrder.None}, seen)
     End Sub
 
     <Fact>
@@ -183,13 +191,19 @@ Public Class TableTests
     Public Sub Table_info_lists_columns_with_type_length_and_nullable()
         Open(main, "CUSTOMERS")
         Dim rows As New List(Of String)
-        Using New Answers(Sub(f)
-                              Dim info As DataTable = CType(CType(f, frmTableInfo).dgv1.DataSource, DataTable)
-                              rows.AddRange(info.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
-                              f.Close()
-                          End Sub)
-            main.TableInfoToolStripMenuItem.PerformClick()
-        End Using
+        ' Kept, so that a connection the form leaves open is not closed by the collector.
+        Dim shown As Form = Nothing
+        Closes(Sub()
+                   Using New Answers(Sub(f)
+                                         shown = f
+                                         Dim info As DataTable = CType(CType(f, frmTableInfo).dgv1.DataSource, DataTable)
+                                         rows.AddRange(info.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+                                         f.Close()
+                                     End Sub)
+                       main.TableInfoToolStripMenuItem.PerformClick()
+                   End Using
+               End Sub)
+        GC.KeepAlive(shown)
         Assert.Equal({"ID DECIMAL 10 N", "NAME VARCHAR 40 Y", "CITY VARCHAR 40 N"}, rows)
     End Sub
 End Class
