@@ -12,7 +12,7 @@ Module Language_es
             ' The whole file goes in unchanged, trailing line break included; an empty file gives
             ' empty text.
             Dim Answer As String = sw.ReadToEnd()
-            lg.Text = Answer.ToString
+            lg.Text = Answer
 
         End Using
 

@@ -52,7 +52,6 @@ Public Class SQL
     Public Function sql_dgv(ByVal cnnSt As String, ByVal st As String, ByVal dgv As DataGridView, ByVal bn As BindingNavigator) As DataGridView
         Using cnn As New OracleConnection(cnnSt)
             cnn.Open()
-            Dim cmd As New OracleCommand(st)
             Dim adapter As New OracleDataAdapter(st, cnn)
             Dim ds As New DataSet
             ' The DataSet is new, so the "Customtable" table filled here is its only table and

@@ -17,8 +17,7 @@ Module SQLCNN
         Using cnn As New OracleConnection
             cnn.ConnectionString = "Data source= " & sv & "; Integrated Security=TRUE"
             cnn.Open()
-            Dim sql_qry As String = st
-            Dim cmd As New OracleCommand(sql_qry, cnn)
+            Dim cmd As New OracleCommand(st, cnn)
             Dim reader As OracleDataReader = cmd.ExecuteReader()
             If reader.HasRows Then
                 While reader.Read()
@@ -42,8 +41,7 @@ Module SQLCNN
             End With
 
             cnn.Open()
-            Dim sql_qry As String = st
-            Dim cmd As New OracleCommand(sql_qry, cnn)
+            Dim cmd As New OracleCommand(st, cnn)
             Dim reader As OracleDataReader = cmd.ExecuteReader()
 
             If reader.HasRows Then
@@ -60,7 +58,6 @@ Module SQLCNN
     Public Function sql_dgv(ByVal cnnSt As String, ByVal st As String, ByVal dgv As DataGridView, ByVal bn As BindingNavigator) As DataGridView
         Using cnn As New OracleConnection(cnnSt)
             cnn.Open()
-            Dim cmd As New OracleCommand(st)
             Dim adapter As New OracleDataAdapter(st, cnn)
             Dim ds As New DataSet
             ' Tables(0) below is this "Customtable" table, the only one in the new DataSet. An

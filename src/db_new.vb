@@ -41,10 +41,7 @@ Public Class db_new
     End Sub
 
     Private Sub load_login_settings()
-        Dim s As String
-
-        s = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
-        txtcnn.Text = s
+        txtcnn.Text = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
         txthidesv.Text = My.Settings.NoLogin_Server
     End Sub
 
@@ -76,12 +73,10 @@ Public Class db_new
                     Exit Sub
                 End If
                 Cursor = Cursors.WaitCursor
-                Dim nsv As String = txthidesv.Text
-                Dim cnn As String = txtcnn.Text
                 Dim sql As String
                 Dim datafile As String = txtIntoDatabase.Text.Replace("'", "''")
 
-                con = New OracleConnection(cnn)
+                con = New OracleConnection(txtcnn.Text)
                 cmd = con.CreateCommand
 
                 If rbPermanent.Checked = True Then
@@ -138,11 +133,9 @@ Public Class db_new
 
             con.Close()
 
-            Dim j As Integer = 0
             For Each tn As TreeNode In TreeView1.Nodes(0).Nodes
                 tn.ForeColor = Color.DarkBlue
                 tn.Tag = "Select databse"
-                j = j + 1
             Next
 
         Catch ex As Exception

@@ -163,7 +163,7 @@ Public Class frmImport
             End If
             Me.Cursor = Cursors.AppStarting
             ' Multiselect is on, but only FileName is read, which is the first selected file.
-            Dim dtRSLocal As DataTable = import_data(dialog.FileName, True, ",", Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dtRSLocal As DataTable = import_data(dialog.FileName, True, ",", Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dtRSLocal
 
             Dim bs As New BindingSource()
@@ -200,7 +200,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, ".", Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, ".", Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dt1
 
             For Each objrowdgv As DataGridViewRow In dgv1Import.Rows
@@ -241,7 +241,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, If(cbDelTab.Checked, vbTab, " "), Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, If(cbDelTab.Checked, vbTab, " "), Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dt1
 
             For Each objrowdgv As DataGridViewRow In dgv1Import.Rows
@@ -281,7 +281,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, txtCBOther.Text, Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, txtCBOther.Text, Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dt1
 
             For Each objrowdgv As DataGridViewRow In dgv1Import.Rows
@@ -321,7 +321,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, ".", Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, ".", Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dt1
 
             For Each objrowdgv As DataGridViewRow In dgv1Import.Rows
@@ -362,7 +362,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, ",", Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, ",", Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dt1
 
             For Each objrowdgv As DataGridViewRow In dgv1Import.Rows
@@ -403,7 +403,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, If(cbDelTab.Checked, vbTab, " "), Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, If(cbDelTab.Checked, vbTab, " "), Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dt1
 
 
@@ -445,7 +445,7 @@ Public Class frmImport
                 Return
             End If
             Me.Cursor = Cursors.AppStarting
-            Dim dt1 As DataTable = import_data(dialog.FileName, True, txtCBOther.Text, Convert.ToInt32(NumericUpDown1.Value.ToString()))
+            Dim dt1 As DataTable = import_data(dialog.FileName, True, txtCBOther.Text, Convert.ToInt32(NumericUpDown1.Value))
             Me.dgv1Import.DataSource = dt1
 
             For Each objrowdgv As DataGridViewRow In dgv1Import.Rows
@@ -505,8 +505,8 @@ Public Class frmImport
             If header Then
                 ' Columns.Add throws on a column name already used, so duplicate header text fails
                 ' the whole import, reported by the caller's Catch.
-                tbl.Columns.Add(CStr(headerItem))
-                tbl.Columns(col).Caption = CStr(headerItem)
+                tbl.Columns.Add(headerItem)
+                tbl.Columns(col).Caption = headerItem
             Else
                 tbl.Columns.Add(String.Format("Column{0}", col))
                 tbl.Columns(col).Caption = String.Format("Column{0}", col + 1)
@@ -524,7 +524,7 @@ Public Class frmImport
                 For Each Item As String In RowItems
                     ' A line with more fields than the header has columns throws here. A shorter
                     ' line leaves its remaining cells DBNull.
-                    dr(col) = CStr(Item)
+                    dr(col) = Item
                     col += 1
                 Next
                 tbl.Rows.Add(dr)
@@ -537,7 +537,7 @@ Public Class frmImport
                 Dim LineRead As String = lines(i)
                 RowItems = LineRead.Split({delimiter}, StringSplitOptions.None)
                 For Each Item As String In RowItems
-                    dr(col) = CStr(Item)
+                    dr(col) = Item
                     col += 1
                 Next
                 tbl.Rows.Add(dr)
@@ -545,8 +545,6 @@ Public Class frmImport
 
             dset = New DataSet
             dset.Tables.Add(tbl)
-            Dim bsrc As New BindingSource()
-            bsrc.DataSource = tbl
         End If
         Return tbl
 
@@ -726,7 +724,7 @@ Public Class frmImport
                     End If
                     ' dt1 was built with Columns.Add(name), which always gives String columns. So
                     ' get_type receives "string" here and every column becomes varchar(750).
-                    mtxt1.Text &= (cl.ColumnName + " ") + get_type(cl.DataType.Name.ToLower).ToString() + "," & vbNewLine
+                    mtxt1.Text &= (cl.ColumnName + " ") + get_type(cl.DataType.Name.ToLower) + "," & vbNewLine
                 Next
 
                 ' NumericUpDown2 counts from 1 (1..100). A value past the last column throws here,
@@ -748,8 +746,7 @@ Public Class frmImport
                     mtxt1.Text &= ")"
                 End If
 
-                Dim Mtxt2 As String = mtxt1.Text
-                Dim theline As String() = Mtxt2.Split(CChar(Environment.NewLine))
+                Dim theline As String() = mtxt1.Text.Split(CChar(Environment.NewLine))
                 Dim sqlText As String = Join(theline, Environment.NewLine)
 
                 cmd = New OracleCommand(sqlText, cnn)
@@ -766,7 +763,7 @@ Public Class frmImport
             pbCreateTable.Value = 0
             lblPbCreateTable.Visible = False
             PictureBox1.Visible = False
-            MsgBox("Error creating table, please check this error: " & vbNewLine & ex.Message.ToString, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Data import")
+            MsgBox("Error creating table, please check this error: " & vbNewLine & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Data import")
             Me.Cursor = Cursors.Default
         End Try
 
@@ -822,7 +819,7 @@ Public Class frmImport
             pbCreateTable.Value = 0
             lblPbCreateTable.Visible = False
             PictureBox1.Visible = False
-            MsgBox("Error importing table, please check this error: " & vbNewLine & ex.Message.ToString, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Data import")
+            MsgBox("Error importing table, please check this error: " & vbNewLine & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Data import")
             ' The rollback drops the table created at step 90. Any rows that Update inserted
             ' before the failure go with it.
             Using cnnrb As New OracleConnection(txthidecnn.Text)

@@ -42,9 +42,7 @@ Public Class frmPrimaryKey
             Else
                 Exit Sub
             End If
-            Dim connS As String
-            connS = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
-            Using connect As New OracleConnection(connS)
+            Using connect As New OracleConnection(Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER"))
                 Dim command As OracleCommand = connect.CreateCommand
                 connect.Open()
                 For Each part As String In st.Split(";"c)

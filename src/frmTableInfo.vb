@@ -48,8 +48,7 @@ Public Class frmTableInfo
         txthidecnn.Visible = False
 
         txthidetable.Text = My.Settings.str_tableName_ColInfo
-        Dim txtpass As String = Decrypt(My.Settings.str_TableName_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
-        txthidecnn.Text = txtpass
+        txthidecnn.Text = Decrypt(My.Settings.str_TableName_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
         Me.Text = "Columns of table " & "'" & txthidetable.Text & "'"
 
         Try

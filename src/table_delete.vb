@@ -63,11 +63,9 @@ Public Class table_delete
             TreeView1.Nodes(0).ForeColor = Color.Chocolate
 
 
-            Dim i As Integer = 0
             For Each tn In TreeView1.Nodes(0).Nodes
                 tn.ForeColor = Color.Black
                 tn.Tag = "Select table"
-                i += 1
             Next
         Catch ex As Exception
             If con IsNot Nothing Then con.Close()
@@ -77,14 +75,13 @@ Public Class table_delete
     End Sub
 
     Private Sub Esc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub
 
     Private Sub load_login_settings()
-        Dim temp_text As String = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
-        txtcnn.Text = temp_text
+        txtcnn.Text = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
         txthidetable.Text = My.Settings.Login_Table_Cnn
         txthidedatabase.Text = My.Settings.NoLogin_Database
         txthidesv.Text = My.Settings.NoLogin_Server
@@ -120,7 +117,6 @@ Public Class table_delete
                 Dim result As DialogResult = MessageBox.Show("Do you want to delete table '" + txttable.Text + "'?", "Delete table", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If result = DialogResult.Yes Then
 
-                    Dim temp_name As String = txthidesv.Text
                     Dim query As String
 
                     con = New OracleConnection(txtcnn.Text)

@@ -23,8 +23,7 @@ Public Class table_update
         Return System.Text.Encoding.ASCII.GetString(DES.CreateDecryptor.TransformFinalBlock(Buffer, 0, Buffer.Length))
     End Function
     Private Sub load_login_settings()
-        Dim striketoeat As String = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
-        txtcnn.Text = striketoeat
+        txtcnn.Text = Decrypt(My.Settings.Login_Main_Cnn, "ENCRYPTION_KEY_PLACEHOLDER")
         txthidetable.Text = My.Settings.Login_Table_Cnn
         txthidedatabase.Text = My.Settings.NoLogin_Database
         txthidesv.Text = My.Settings.NoLogin_Server
@@ -115,11 +114,9 @@ Public Class table_update
             End While
             con.Close()
             TreeView1.Nodes(0).ForeColor = Color.DarkBlue
-            Dim intI As Integer = 0
             For Each TreeNew In TreeView1.Nodes(0).Nodes
                 TreeNew.ForeColor = Color.DarkBlue
                 TreeNew.Tag = "Select table"
-                intI = intI + 1
             Next
         Catch ex As Exception
             If con IsNot Nothing Then con.Close()
@@ -128,15 +125,10 @@ Public Class table_update
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
         Try
-            Dim db As String = "" & txthidesv.Text & ""
-            Dim cnn As String = txtcnn.Text
-            con = New Oracle.DataAccess.Client.OracleConnection(cnn)
+            con = New Oracle.DataAccess.Client.OracleConnection(txtcnn.Text)
             cmd = con.CreateCommand
-            Dim sql2 As String = txtresult.Text
-            Dim lines() = sql2.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
-            Dim clean As String = Join(lines, Environment.NewLine)
             con.Open()
-            adap = New Oracle.DataAccess.Client.OracleDataAdapter(clean, con)
+            adap = New Oracle.DataAccess.Client.OracleDataAdapter(txtresult.Text, con)
             ds = New Data.DataSet
             adap.Fill(ds)
             con.Close()
@@ -180,7 +172,7 @@ Public Class table_update
             If cboDataType.Text <> "" And txtcolumn.Text <> "" Then
                 btnAdd1.Enabled = True
                 txtpreview.Text = txtcolumn.Text
-                txtpreview.Text += " " + cboDataType.Text + ""
+                txtpreview.Text += " " + cboDataType.Text
                 If txtlength.Text <> "" Then
                     txtpreview.Text += " (" & txtlength.Text & ")"
                 End If
@@ -214,46 +206,46 @@ Public Class table_update
             If rbAdd.Checked = True Then
                 If cbPK.Checked = True And cbNotNull.Checked = True Then
                     Dim sqlpk = txtcolumn.Text
-                    txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
+                    txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text
                     txtresult.Text += vbNewLine & "ADD COLUMN " + txtpreview.Text + ","
-                    txtresult.Text += vbNewLine & "ADD CONSTRAINT " + txthidetable.Text + "_" + sqlpk.ToString + "_pk PRIMARY KEY (" + sqlpk.ToString + ")"
+                    txtresult.Text += vbNewLine & "ADD CONSTRAINT " + txthidetable.Text + "_" + sqlpk + "_pk PRIMARY KEY (" + sqlpk + ")"
                     txtpreview.Clear()
                 Else
                     Dim sql = txtpreview.Text
-                    txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
-                    txtresult.Text += vbNewLine & "ADD COLUMN " + sql.ToString
+                    txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text
+                    txtresult.Text += vbNewLine & "ADD COLUMN " + sql
                 End If
             ElseIf rbRemove.Checked = True Then
                 If cbPK.Checked = True And cbNotNull.Checked = True Then
                     Dim sql2 = txtpreview.Text
-                    txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
-                    txtresult.Text += vbNewLine & "DROP CONSTRAINT " + txthidetable.Text + "_" + sql2.ToString + "_pk"
+                    txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text
+                    txtresult.Text += vbNewLine & "DROP CONSTRAINT " + txthidetable.Text + "_" + sql2 + "_pk"
                 ElseIf cbNotNull.Checked = True Then
                     Dim sql3 = txtpreview.Text
                     If cbNotNull.Checked = True Then
-                        txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & vbNewLine & "ALTER COLUMN " + sql3.ToString + " " + cboDataType.Text + " NULL"
+                        txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text & vbNewLine & "ALTER COLUMN " + sql3 + " " + cboDataType.Text + " NULL"
                     End If
                 Else
                     Dim sql1 = txtpreview.Text
-                    txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
-                    txtresult.Text += vbNewLine & "DROP COLUMN " + sql1.ToString
+                    txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text
+                    txtresult.Text += vbNewLine & "DROP COLUMN " + sql1
                     txtpreview.Clear()
                 End If
             ElseIf rbUpdate.Checked = True Then
                 If cbPK.Checked = True Then
                     Dim sql3 = txtcolumn.Text
-                    txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
-                    txtresult.Text += vbNewLine & "ADD CONSTRAINT " + txthidetable.Text + "_" + sql3.ToString + "_pk PRIMARY KEY (" + sql3.ToString + ")"
+                    txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text
+                    txtresult.Text += vbNewLine & "ADD CONSTRAINT " + txthidetable.Text + "_" + sql3 + "_pk PRIMARY KEY (" + sql3 + ")"
                     txtpreview.Clear()
                 ElseIf cbNotNull.Checked = True Then
                     Dim sql3 = txtpreview.Text
                     If cbNotNull.Checked = True Then
-                        txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & vbNewLine & "ALTER COLUMN " + sql3.ToString + " " + cboDataType.Text + " NOT NULL"
+                        txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text & vbNewLine & "ALTER COLUMN " + sql3 + " " + cboDataType.Text + " NOT NULL"
                     End If
                 Else
                     Dim sql3 = txtpreview.Text
-                    txtresult.Text = "" & "ALTER TABLE " & txtcurrenttable.Text & ""
-                    txtresult.Text += vbNewLine & "MODIFY COLUMN " + sql3.ToString
+                    txtresult.Text = "ALTER TABLE " & txtcurrenttable.Text
+                    txtresult.Text += vbNewLine & "MODIFY COLUMN " + sql3
                     txtpreview.Clear()
                 End If
             End If
