@@ -108,7 +108,7 @@ Public Class db_new
         End Try
     End Sub
 
-    Private Sub btnRefresh_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         Try
             con = New OracleConnection(txtcnn.Text)
             Dim sql As String = "SELECT TABLESPACE_NAME FROM USER_TABLESPACES"

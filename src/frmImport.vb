@@ -65,7 +65,7 @@ Public Class frmImport
         txthidesv.Text = My.Settings.NoLogin_Server
     End Sub
 
-    Private Sub frmHello1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.BackColor = My.Settings.Frm_Color
 
@@ -563,7 +563,7 @@ Public Class frmImport
     ''' Clearing the other boxes raises their CheckedChanged handlers. Those act only when their own
     ''' box becomes checked, so this does not cascade.
     ''' </summary>
-    Private Sub cbCommaImport_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelComma.CheckedChanged
+    Private Sub cbDelComma_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelComma.CheckedChanged
         If cbDelComma.Checked = True Then
             cbDelPoint.Checked = False
             cbDelTab.Checked = False
@@ -572,7 +572,7 @@ Public Class frmImport
         End If
     End Sub
 
-    Private Sub cbPointImport_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelPoint.CheckedChanged
+    Private Sub cbDelPoint_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelPoint.CheckedChanged
         If cbDelPoint.Checked = True Then
             cbDelComma.Checked = False
             cbDelTab.Checked = False
@@ -618,7 +618,7 @@ Public Class frmImport
         Next
     End Sub
 
-    Private Sub Button1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateTable.Click
+    Private Sub btnCreateTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateTable.Click
         Me.Cursor = Cursors.WaitCursor
         ' Before any import the grid has no columns, and this check catches that.
         If Me.dgv1Import.Columns.Count = 0 Or Me.dgv1Import.Rows.Count = 0 Then
@@ -857,7 +857,7 @@ Public Class frmImport
 
     End Function
 
-    Private Sub cbTab_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelTab.CheckedChanged
+    Private Sub cbDelTab_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelTab.CheckedChanged
         If cbDelTab.Checked = True Then
             cbDelPoint.Checked = False
             cbDelComma.Checked = False
@@ -866,7 +866,7 @@ Public Class frmImport
         End If
     End Sub
 
-    Private Sub cbSpace_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelSpace.CheckedChanged
+    Private Sub cbDelSpace_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelSpace.CheckedChanged
         If cbDelSpace.Checked = True Then
             cbDelPoint.Checked = False
             cbDelComma.Checked = False
@@ -879,7 +879,7 @@ Public Class frmImport
     ''' txtCBOther is editable only while Other is checked. Its text is passed to Split as the
     ''' delimiter unchanged, so a delimiter of several characters is matched as a whole.
     ''' </summary>
-    Private Sub cbOther_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelOther.CheckedChanged
+    Private Sub cbDelOther_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbDelOther.CheckedChanged
         If cbDelOther.Checked = True Then
             txtCBOther.Enabled = True
             cbDelPoint.Checked = False

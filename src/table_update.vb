@@ -32,7 +32,7 @@ Public Class table_update
         hp1.HelpNamespace = Application.StartupPath & "\dochelp.chm"
         Help.ShowHelp(Me, hp1.HelpNamespace, HelpNavigator.TopicId, "6")
     End Sub
-    Private Sub Update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub table_update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BackColor = My.Settings.Frm_Color
         cboDataType.Items.Add("NVARCHAR")
         cboDataType.Items.Add("VARCHAR")
@@ -123,7 +123,7 @@ Public Class table_update
             MsgBox("Error reading columns" & vbNewLine & "Cause : " & ex.Message, MsgBoxStyle.Exclamation, "Update info")
         End Try
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
+    Private Sub btnExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
         Try
             con = New Oracle.DataAccess.Client.OracleConnection(txtcnn.Text)
             cmd = con.CreateCommand
@@ -192,7 +192,7 @@ Public Class table_update
             End If
         End If
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnAdd1.Click
+    Private Sub btnAdd1_Click(sender As Object, e As EventArgs) Handles btnAdd1.Click
         dgv1.Columns(0).Visible = True
         dgv1.Columns(1).Visible = True
         dgv1.Columns(2).Visible = True
@@ -251,7 +251,7 @@ Public Class table_update
             End If
         End If
     End Sub
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnDiscard.Click
+    Private Sub btnDiscard_Click(sender As Object, e As EventArgs) Handles btnDiscard.Click
         txtcolumn.Clear()
         cboDataType.Text = ""
         dgv1.Rows.Clear()
@@ -273,7 +273,7 @@ Public Class table_update
             txtcolumn.Text = TreeView1.SelectedNode.Text
         End If
     End Sub
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles rbAdd.CheckedChanged
+    Private Sub rbAdd_CheckedChanged(sender As Object, e As EventArgs) Handles rbAdd.CheckedChanged
         txtcolumn.Enabled = False
         cboDataType.Enabled = False
         cbNotNull.Enabled = False
@@ -286,7 +286,7 @@ Public Class table_update
         txtlength.Text = ""
         cbNotNull.Checked = False
     End Sub
-    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles rbRemove.CheckedChanged
+    Private Sub rbRemove_CheckedChanged(sender As Object, e As EventArgs) Handles rbRemove.CheckedChanged
         txtcolumn.Enabled = False
         cboDataType.Enabled = False
         cbNotNull.Enabled = False
@@ -299,7 +299,7 @@ Public Class table_update
         cboDataType.Text = ""
         cbNotNull.Checked = False
     End Sub
-    Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles rbUpdate.CheckedChanged
+    Private Sub rbUpdate_CheckedChanged(sender As Object, e As EventArgs) Handles rbUpdate.CheckedChanged
         txtcolumn.Enabled = False
         cboDataType.Enabled = False
         cbNotNull.Enabled = False
