@@ -9,14 +9,14 @@ Public Class frmShowHideColumn
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
-        Dim tabImport As TabControl = frmSelectionPanel.tcTables
-        For i As Integer = 0 To clb1.items.count - 1
-            If clb1.getitemcheckstate(i) = CheckState.Checked Then
-                CType(tabImport.SelectedTab.Controls(0), DataGridView).Columns(i).Visible = True
+        Dim tabTables As TabControl = frmSelectionPanel.tcTables
+        For i As Integer = 0 To clb1.Items.Count - 1
+            If clb1.GetItemCheckState(i) = CheckState.Checked Then
+                CType(tabTables.SelectedTab.Controls(0), DataGridView).Columns(i).Visible = True
                 My.Settings.DataTable_value = dt
             End If
-            If clb1.getitemcheckstate(i) = CheckState.Unchecked Then 'or please put "else" instead "if"(if use this), it is meaning if not checked then same
-                CType(tabImport.SelectedTab.Controls(0), DataGridView).Columns(i).Visible = False
+            If clb1.GetItemCheckState(i) = CheckState.Unchecked Then 'or please put "else" instead "if"(if use this), it is meaning if not checked then same
+                CType(tabTables.SelectedTab.Controls(0), DataGridView).Columns(i).Visible = False
                 My.Settings.DataTable_value = dt
             End If
         Next
@@ -24,36 +24,34 @@ Public Class frmShowHideColumn
 
     Private Sub btnHideAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHideAll.Click
 
-        For i As Integer = 0 To clb1.items.count - 1
-            clb1.setitemchecked(i, False)
+        For i As Integer = 0 To clb1.Items.Count - 1
+            clb1.SetItemChecked(i, False)
         Next
 
     End Sub
 
     Private Sub btnShowAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowAll.Click
-        For i As Integer = 0 To clb1.items.count - 1
-            clb1.setitemchecked(i, True)
+        For i As Integer = 0 To clb1.Items.Count - 1
+            clb1.SetItemChecked(i, True)
         Next
     End Sub
 
     Private Sub frmShowHideColumn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.BackColor = My.Settings.Frm_Color
-        Dim tabImport As TabControl = frmSelectionPanel.tcTables
-
-        Me.BackColor = My.Settings.Frm_Color
+        Dim tabTables As TabControl = frmSelectionPanel.tcTables
 
         dt = My.Settings.DataTable_value
 
         For Each column As DataColumn In dt.Columns
-            clb1.items.add(column.ColumnName, True)
+            clb1.Items.Add(column.ColumnName, True)
         Next
 
-        For i As Integer = 0 To clb1.items.count - 1
-            If CType(tabImport.SelectedTab.Controls(0), DataGridView).Columns(i).Visible Then
-                clb1.setitemchecked(i, True)
+        For i As Integer = 0 To clb1.Items.Count - 1
+            If CType(tabTables.SelectedTab.Controls(0), DataGridView).Columns(i).Visible Then
+                clb1.SetItemChecked(i, True)
             Else
-                clb1.setitemchecked(i, False)
+                clb1.SetItemChecked(i, False)
             End If
         Next
         clb1.CheckOnClick = True
